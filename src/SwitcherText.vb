@@ -1,0 +1,396 @@
+Public Class SwitcherText
+
+    Private TabLessTabControl_ As New TabLessTabControl
+    Dim ButtBack As Color = Color.White
+    Dim ButtFore As Color = Color.Black
+    Dim LBLBack As Color = Color.White
+    Dim LBLFore As Color = Color.Black
+
+    Dim ButtonHover_ As Color = Color.Gray
+    Dim ButMD As Color = Color.DimGray
+
+    Enum ExCorners
+        None
+        TopLeft
+        TopRight
+        BottomLeft
+        BottomRight
+        TopCorners
+        BottomCorners
+        LeftCorners
+        RightCorners
+        All
+    End Enum
+    Dim ExC As ExCorners
+    Dim Rad As Integer = 20
+    Enum Lang
+        English
+        Française
+        Español
+        Deutsch
+        Nederlands
+    End Enum
+
+    Dim Langu As Lang = Lang.English
+    Dim LabelBorder_ As BorderStyle = BorderStyle.FixedSingle
+
+    Dim OL As Color = Color.Gray
+
+    Public Property ButtonMouseDownColor() As Color
+        Get
+            Return ButMD
+        End Get
+        Set(ByVal value As Color)
+            ButMD = value
+        End Set
+    End Property
+
+    Public Property ButtonHoverColor() As Color
+        Get
+            Return ButtonHover_
+        End Get
+        Set(ByVal value As Color)
+            ButtonHover_ = value
+        End Set
+    End Property
+
+    Public Property ButtonBackColor() As Color
+        Get
+            Return ButtBack
+        End Get
+        Set(ByVal value As Color)
+            ButtBack = value
+            BckButton.BackColor = value
+            FwButton.BackColor = value
+        End Set
+    End Property
+
+
+    Public Property ButtonForeColor() As Color
+        Get
+            Return ButtFore
+        End Get
+        Set(ByVal value As Color)
+            ButtFore = value
+            BckButton.ForeColor = value
+            FwButton.ForeColor = value
+        End Set
+    End Property
+
+    Public Property LabelBackColor() As Color
+        Get
+            Return LBLBack
+        End Get
+        Set(ByVal value As Color)
+            LBLBack = value
+            ' The labels have transparent backgrounds, so this panel colour is what shows behind
+            ' them.
+            TableLayoutPanel1.BackColor = value
+        End Set
+    End Property
+
+
+    Public Property LabelForeColor() As Color
+        Get
+            Return LBLFore
+        End Get
+        Set(ByVal value As Color)
+            LBLFore = value
+            StateLabel.ForeColor = value
+        End Set
+    End Property
+
+
+    Public Property Language() As Lang
+        Get
+            Return Langu
+        End Get
+        Set(ByVal value As Lang)
+            Langu = value
+            AdjustStateLabel()
+        End Set
+    End Property
+
+    Public Property LabelBorder() As BorderStyle
+        Get
+            Return LabelBorder_
+        End Get
+        Set(ByVal value As BorderStyle)
+            LabelBorder_ = value
+            TableLayoutPanel1.BorderStyle = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' This colours only the neighbour labels. The centre label uses LabelForeColor.
+    ''' </summary>
+    Public Property OtherLabelsForeColor() As Color
+        Get
+            Return OL
+        End Get
+        Set(ByVal value As Color)
+            OL = value
+            rArrow.ForeColor = value
+            lArrow.ForeColor = value
+        End Set
+    End Property
+
+
+
+    Private Sub Switcher_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' Arcs in 40×40 boxes give fixed corners of radius 20, whatever Radius is set to.
+        Dim gc As New Drawing2D.GraphicsPath()
+        gc.StartFigure()
+        gc.AddArc(New Rectangle(0, 0, 40, 40), 180, 90)
+        gc.AddLine(40, 0, Me.Width - 40, 0)
+        gc.AddArc(New Rectangle(Me.Width - 40, 0, 40, 40), -90, 90)
+        gc.AddLine(Me.Width, 40, Me.Width, Me.Height - 40)
+        gc.AddArc(New Rectangle(Me.Width - 40, Me.Height - 40, 40, 40), 0, 90)
+        gc.AddLine(Me.Width - 40, Me.Height, 40, Me.Height)
+        gc.AddArc(New Rectangle(0, Me.Height - 40, 40, 40), 90, 90)
+        gc.CloseFigure()
+        Me.Region = New Region(gc)
+    End Sub
+
+
+
+    Private Sub Switcher_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+        Dim gc As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath()
+
+        gc.StartFigure()
+        gc.AddArc(New Rectangle(0, 0, 40, 40), 180, 90)
+        gc.AddLine(40, 0, Me.Width - 40, 0)
+        gc.AddArc(New Rectangle(Me.Width - 40, 0, 40, 40), -90, 90)
+        gc.AddLine(Me.Width, 40, Me.Width, Me.Height - 40)
+        gc.AddArc(New Rectangle(Me.Width - 40, Me.Height - 40, 40, 40), 0, 90)
+        gc.AddLine(Me.Width - 40, Me.Height, 40, Me.Height)
+        gc.AddArc(New Rectangle(0, Me.Height - 40, 40, 40), 90, 90)
+        gc.CloseFigure()
+        Me.Region = New Region(gc)
+    End Sub
+
+    Private Sub L() Handles Me.Load
+        AdjustStateLabel()
+    End Sub
+
+    Public Property TabLessTabControl() As TabLessTabControl
+        Get
+            Return TabLessTabControl_
+        End Get
+        Set(ByVal value As TabLessTabControl)
+            ' Only a repaint happens here. The labels and button states change on the next click
+            ' or load.
+            TabLessTabControl_ = value
+            Invalidate()
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Fills the centre label with the current page name and the side labels with the neighbour
+    ''' names. It relies on the button Enabled flags to know whether a neighbour exists, so the
+    ''' click handlers must set those flags before calling this. Any exception is swallowed and
+    ''' leaves the labels partly updated.
+    ''' </summary>
+    Sub AdjustStateLabel()
+        ' With no pages there is nothing to show, so every label keeps its old text.
+        If Not TabLessTabControl_.TabCount = 0 Then
+            Try
+                StateLabel.Text = TabLessTabControl_.SelectedTab.Text
+
+                If BckButton.Enabled = False Then
+                    lArrow.Text = ""
+                Else
+                    ' Step the selection one page back only long enough to read that page's name,
+                    ' then step forward again. The net selection is unchanged, but the tab control
+                    ' really switches pages twice.
+                    TabLessTabControl_.SelectedIndex -= 1
+
+                    Refresh()
+                    lArrow.Text = TabLessTabControl_.SelectedTab.Text
+                    TabLessTabControl_.SelectedIndex += 1
+                    Refresh()
+                End If
+                If FwButton.Enabled = False Then
+                    rArrow.Text = ""
+                Else
+                    TabLessTabControl_.SelectedIndex += 1
+                    Refresh()
+                    rArrow.Text = TabLessTabControl_.SelectedTab.Text
+                    TabLessTabControl_.SelectedIndex -= 1
+                    Refresh()
+                End If
+
+            Catch ex As Exception
+
+            End Try
+        End If
+    End Sub
+
+
+    Public DispWorker As Integer = 1
+    Private Sub BckBtnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BckButton.Click
+
+        TabLessTabControl_.SelectedIndex -= 1
+        ' DispWorker holds the page number counted from 1, so index 0 gives 1.
+        DispWorker = TabLessTabControl_.SelectedIndex + 1
+
+        If TabLessTabControl_.SelectedIndex = 0 Then
+            BckButton.Enabled = False
+
+        Else
+
+            BckButton.Enabled = True
+
+
+        End If
+        ' After a step back there is always a later page, so forward is always enabled again.
+        FwButton.Enabled = True
+
+        If EnAni Then
+            ' Slides the label strip right one pixel per step, with a repaint and a 1 ms sleep
+            ' each time, all on the UI thread. With the designer width of 124 that is 125 steps,
+            ' so input is blocked for at least that long.
+            For x = 53 To 53 + StateLabel.Width
+
+                TableLayoutPanel1.Left = x
+
+                Refresh()
+
+                Threading.Thread.Sleep(1)
+            Next x
+        End If
+        ' The labels are updated while the strip is still shifted, then it snaps back. 53 is the
+        ' strip's resting Left, the same as the back button's width.
+        AdjustStateLabel()
+        TableLayoutPanel1.Left = 53
+    End Sub
+
+    Private Sub FwBtnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FwButton.Click
+
+        TabLessTabControl_.SelectedIndex += 1
+
+        DispWorker = TabLessTabControl_.SelectedIndex + 1
+        ' Forward is disabled on the last page, TabCount - 1, so SelectedIndex never passes the
+        ' end.
+        If TabLessTabControl_.SelectedIndex = TabLessTabControl_.TabCount - 1 Then
+            FwButton.Enabled = False
+
+        Else
+            FwButton.Enabled = True
+        End If
+        ' After a step forward there is always an earlier page, so back is always enabled again.
+        BckButton.Enabled = True
+
+        If EnAni Then
+            ' This is the mirror of the back slide. The strip moves left by the label width, one
+            ' pixel per step.
+            For x = 53 To 53 - StateLabel.Width Step -1
+
+                TableLayoutPanel1.Left = x
+
+                Refresh()
+
+                Threading.Thread.Sleep(1)
+
+            Next x
+        End If
+
+        AdjustStateLabel()
+        TableLayoutPanel1.Left = 53
+    End Sub
+
+    Dim EnAni As Boolean = True
+    Public Property EnableAnimation() As Boolean
+        Get
+            Return EnAni
+        End Get
+        Set(ByVal value As Boolean)
+            EnAni = value
+        End Set
+    End Property
+
+    Private Sub ButtonHov(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FwButton.MouseEnter, BckButton.MouseEnter
+        Dim But As Label = TryCast(sender, Label)
+        But.ForeColor = ButtonHover_
+
+    End Sub
+
+    Private Sub ButtonMD(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FwButton.MouseDown, BckButton.MouseDown
+        Dim But As Label = TryCast(sender, Label)
+        But.ForeColor = ButMD
+    End Sub
+
+    ''' <summary>
+    ''' Either button can raise this, so both are reset to the normal fore colour.
+    ''' </summary>
+    Private Sub ButL() Handles FwButton.MouseLeave, BckButton.MouseLeave
+        BckButton.ForeColor = ButtFore
+        FwButton.ForeColor = ButtFore
+
+    End Sub
+
+
+    ''' <summary>
+    ''' The pointer is still over the button when the mouse is released, so the hover colour comes
+    ''' back rather than the normal colour.
+    ''' </summary>
+    Private Sub ButUp(sender As Object, e As System.EventArgs) Handles FwButton.MouseUp, BckButton.MouseUp
+        Dim But As Label = TryCast(sender, Label)
+        But.ForeColor = ButtonHover_
+    End Sub
+
+    Public Property Radius() As Integer
+        Get
+            Return Rad
+        End Get
+        Set(ByVal value As Integer)
+            Rad = value
+            AdjustRadius()
+        End Set
+    End Property
+
+    Public Property ExcludedCornersFromRadius As ExCorners
+        Get
+            Return ExC
+        End Get
+        Set(ByVal value As ExCorners)
+            ExC = value
+            AdjustRadius()
+        End Set
+    End Property
+
+    Private Sub AdjustRadius() Handles Me.Resize
+        If ExC = ExCorners.None Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.None)
+
+        ElseIf ExC = ExCorners.TopLeft Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.TopLeft)
+
+        ElseIf ExC = ExCorners.TopRight Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.TopRight)
+
+        ElseIf ExC = ExCorners.BottomLeft Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.BottomLeft)
+
+        ElseIf ExC = ExCorners.BottomRight Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.BottomRight)
+
+        ElseIf ExC = ExCorners.TopCorners Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.TopLeft Or Shape.Corner.TopRight)
+        ElseIf ExC = ExCorners.BottomCorners Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.BottomRight Or Shape.Corner.BottomLeft)
+        ElseIf ExC = ExCorners.LeftCorners Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.TopLeft Or Shape.Corner.BottomLeft)
+        ElseIf ExC = ExCorners.RightCorners Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.TopRight Or Shape.Corner.BottomRight)
+        ElseIf ExC = ExCorners.All Then
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.TopLeft Or Shape.Corner.TopRight Or Shape.Corner.BottomRight Or Shape.Corner.BottomLeft)
+
+        Else
+            ' Any value outside the enum is treated the same as None.
+            Region = Shape.RoundedRegion(ClientRectangle, Rad, Shape.Corner.None)
+        End If
+    End Sub
+
+End Class
