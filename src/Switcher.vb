@@ -73,7 +73,6 @@ Public NotInheritable Class Switcher
 
     ''' <summary>
     ''' Runs on every Resize and whenever Radius or ExcludedCornersFromRadius changes.
-    ''' Switcher_Resize also sets Region on Resize, and each assignment replaces the whole Region.
     ''' </summary>
     Private Sub AdjustRadius() Handles MyBase.Resize
         If ExC = ExCorners.None Then
@@ -188,44 +187,6 @@ Public NotInheritable Class Switcher
         End Set
     End Property
 
-
-    'Auto Adjusting Corners
-    Private Sub Switcher_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim RegionPath As New System.Drawing.Drawing2D.GraphicsPath
-        With RegionPath
-            .StartFigure()
-            ' Fixed 40-pixel arcs give corners of radius 20 whatever Radius holds. At the minimum
-            ' 200x40 size the arcs meet, each end is a half circle and the vertical lines have
-            ' zero length.
-            .AddArc(New Rectangle(0, 0, 40, 40), 180, 90)
-            .AddLine(40, 0, Me.Width - 40, 0)
-            .AddArc(New Rectangle(Me.Width - 40, 0, 40, 40), -90, 90)
-            .AddLine(Me.Width, 40, Me.Width, Me.Height - 40)
-            .AddArc(New Rectangle(Me.Width - 40, Me.Height - 40, 40, 40), 0, 90)
-            .AddLine(Me.Width - 40, Me.Height, 40, Me.Height)
-            .AddArc(New Rectangle(0, Me.Height - 40, 40, 40), 90, 90)
-            .CloseFigure()
-            Me.Region = New Region(RegionPath)
-        End With
-        ' Load sets the label text colour to black, replacing whatever LabelForeColor held before.
-        StateLabel.ForeColor = Color.Black
-    End Sub
-
-    Private Sub Switcher_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
-        Dim RegionPath As New System.Drawing.Drawing2D.GraphicsPath
-        With RegionPath
-            .StartFigure()
-            .AddArc(New Rectangle(0, 0, 40, 40), 180, 90)
-            .AddLine(40, 0, Me.Width - 40, 0)
-            .AddArc(New Rectangle(Me.Width - 40, 0, 40, 40), -90, 90)
-            .AddLine(Me.Width, 40, Me.Width, Me.Height - 40)
-            .AddArc(New Rectangle(Me.Width - 40, Me.Height - 40, 40, 40), 0, 90)
-            .AddLine(Me.Width - 40, Me.Height, 40, Me.Height)
-            .AddArc(New Rectangle(0, Me.Height - 40, 40, 40), 90, 90)
-            .CloseFigure()
-            Me.Region = New Region(RegionPath)
-        End With
-    End Sub
 
     ''' <summary>
     ''' A second Load handler, so the label shows the real page count once the control has loaded.

@@ -137,39 +137,6 @@ Public Class SwitcherText
 
 
 
-    Private Sub Switcher_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-        ' Arcs in 40×40 boxes give fixed corners of radius 20, whatever Radius is set to.
-        Dim gc As New Drawing2D.GraphicsPath()
-        gc.StartFigure()
-        gc.AddArc(New Rectangle(0, 0, 40, 40), 180, 90)
-        gc.AddLine(40, 0, Me.Width - 40, 0)
-        gc.AddArc(New Rectangle(Me.Width - 40, 0, 40, 40), -90, 90)
-        gc.AddLine(Me.Width, 40, Me.Width, Me.Height - 40)
-        gc.AddArc(New Rectangle(Me.Width - 40, Me.Height - 40, 40, 40), 0, 90)
-        gc.AddLine(Me.Width - 40, Me.Height, 40, Me.Height)
-        gc.AddArc(New Rectangle(0, Me.Height - 40, 40, 40), 90, 90)
-        gc.CloseFigure()
-        Me.Region = New Region(gc)
-    End Sub
-
-
-
-    Private Sub Switcher_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        Dim gc As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath()
-
-        gc.StartFigure()
-        gc.AddArc(New Rectangle(0, 0, 40, 40), 180, 90)
-        gc.AddLine(40, 0, Me.Width - 40, 0)
-        gc.AddArc(New Rectangle(Me.Width - 40, 0, 40, 40), -90, 90)
-        gc.AddLine(Me.Width, 40, Me.Width, Me.Height - 40)
-        gc.AddArc(New Rectangle(Me.Width - 40, Me.Height - 40, 40, 40), 0, 90)
-        gc.AddLine(Me.Width - 40, Me.Height, 40, Me.Height)
-        gc.AddArc(New Rectangle(0, Me.Height - 40, 40, 40), 90, 90)
-        gc.CloseFigure()
-        Me.Region = New Region(gc)
-    End Sub
-
     Private Sub L() Handles Me.Load
         AdjustStateLabel()
     End Sub
@@ -251,7 +218,7 @@ Public Class SwitcherText
             ' Slides the label strip right one pixel per step, with a repaint and a 1 ms sleep
             ' each time, all on the UI thread. With the designer width of 124 that is 125 steps,
             ' so input is blocked for at least that long.
-            For x = 53 To 53 + StateLabel.Width
+            For x = BckButton.Width To BckButton.Width + StateLabel.Width
 
                 TableLayoutPanel1.Left = x
 
@@ -260,10 +227,10 @@ Public Class SwitcherText
                 Threading.Thread.Sleep(1)
             Next x
         End If
-        ' The labels are updated while the strip is still shifted, then it snaps back. 53 is the
-        ' strip's resting Left, the same as the back button's width.
+        ' The labels are updated while the strip is still shifted, then it snaps back to its
+        ' resting Left, the back button's width.
         AdjustStateLabel()
-        TableLayoutPanel1.Left = 53
+        TableLayoutPanel1.Left = BckButton.Width
     End Sub
 
     Private Sub FwBtnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FwButton.Click
@@ -285,7 +252,7 @@ Public Class SwitcherText
         If EnAni Then
             ' This is the mirror of the back slide. The strip moves left by the label width, one
             ' pixel per step.
-            For x = 53 To 53 - StateLabel.Width Step -1
+            For x = BckButton.Width To BckButton.Width - StateLabel.Width Step -1
 
                 TableLayoutPanel1.Left = x
 
@@ -297,7 +264,7 @@ Public Class SwitcherText
         End If
 
         AdjustStateLabel()
-        TableLayoutPanel1.Left = 53
+        TableLayoutPanel1.Left = BckButton.Width
     End Sub
 
     Dim EnAni As Boolean = True
