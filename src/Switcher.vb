@@ -200,8 +200,7 @@ Public NotInheritable Class Switcher
             Return TabLessTabControl_
         End Get
         Set(value As TabLessTabControl)
-            ' DispWorker and the buttons' Enabled states keep their old values; only the label
-            ' text is refreshed.
+            ' DispWorker, the buttons' Enabled states and the label follow the new control.
             TabLessTabControl_ = value
             AdJustStateLabel()
             'Forces us to redraw
@@ -210,8 +209,11 @@ Public NotInheritable Class Switcher
     End Property
 
     Private Sub AdJustStateLabel()
+        DispWorker = TabLessTabControl_.SelectedIndex + 1
+        BckButton.Enabled = TabLessTabControl_.SelectedIndex > 0
+        FwButton.Enabled = TabLessTabControl_.SelectedIndex < TabLessTabControl_.TabCount - 1
         ' Example: DispWorker 2, TabCount 5 and Deutsch give "Seite 2 von 5". With no tabs the
-        ' label shows page 1 of 0.
+        ' label shows page 0 of 0.
         If Langu = Lang.English Then
             StateLabel.Text = "Page " & DispWorker & " of " & TabLessTabControl_.TabCount
         ElseIf Langu = Lang.Française Then
@@ -241,7 +243,7 @@ Public NotInheritable Class Switcher
         AdJustStateLabel()
     End Sub
     ''' <summary>
-    ''' Page number shown in the label, counted from 1 and kept in step by the two button handlers.
+    ''' Page number shown in the label, counted from 1 and kept in step with the selected page.
     ''' </summary>
     Public DispWorker As Integer = 1
     Private Sub FwBtnClick(ByVal sender As Object, ByVal e As EventArgs) Handles FwButton.Click

@@ -146,46 +146,38 @@ Public Class SwitcherText
             Return TabLessTabControl_
         End Get
         Set(ByVal value As TabLessTabControl)
-            ' Only a repaint happens here. The labels and button states change on the next click
-            ' or load.
+            ' The labels and button states follow the new control at once.
             TabLessTabControl_ = value
+            AdjustStateLabel()
             Invalidate()
         End Set
     End Property
 
     ''' <summary>
     ''' Fills the centre label with the current page name and the side labels with the neighbour
-    ''' names. It relies on the button Enabled flags to know whether a neighbour exists, so the
-    ''' click handlers must set those flags before calling this. Any exception is swallowed and
-    ''' leaves the labels partly updated.
+    ''' names. It first sets DispWorker and the button Enabled flags from the selected page, and
+    ''' those flags tell whether a neighbour exists. Any exception is swallowed and leaves the
+    ''' labels partly updated.
     ''' </summary>
     Sub AdjustStateLabel()
-        ' With no pages there is nothing to show, so every label keeps its old text.
+        ' With no pages there is nothing to show, so every label and button keeps its old state.
         If Not TabLessTabControl_.TabCount = 0 Then
+            DispWorker = TabLessTabControl_.SelectedIndex + 1
+            BckButton.Enabled = TabLessTabControl_.SelectedIndex > 0
+            FwButton.Enabled = TabLessTabControl_.SelectedIndex < TabLessTabControl_.TabCount - 1
             Try
                 StateLabel.Text = TabLessTabControl_.SelectedTab.Text
 
                 If BckButton.Enabled = False Then
                     lArrow.Text = ""
                 Else
-                    ' Step the selection one page back only long enough to read that page's name,
-                    ' then step forward again. The net selection is unchanged, but the tab control
-                    ' really switches pages twice.
-                    TabLessTabControl_.SelectedIndex -= 1
-
-                    Refresh()
-                    lArrow.Text = TabLessTabControl_.SelectedTab.Text
-                    TabLessTabControl_.SelectedIndex += 1
-                    Refresh()
+                    ' The neighbour's name is read from its page, so the selection never moves.
+                    lArrow.Text = TabLessTabControl_.TabPages(TabLessTabControl_.SelectedIndex - 1).Text
                 End If
                 If FwButton.Enabled = False Then
                     rArrow.Text = ""
                 Else
-                    TabLessTabControl_.SelectedIndex += 1
-                    Refresh()
-                    rArrow.Text = TabLessTabControl_.SelectedTab.Text
-                    TabLessTabControl_.SelectedIndex -= 1
-                    Refresh()
+                    rArrow.Text = TabLessTabControl_.TabPages(TabLessTabControl_.SelectedIndex + 1).Text
                 End If
 
             Catch ex As Exception

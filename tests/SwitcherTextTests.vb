@@ -25,6 +25,14 @@ Public Class SwitcherTextTests
             Assert.Equal("TabPage1|TabPage2|TabPage3", shown())
             Assert.True(lefts.Max() > bck.Width)
             Assert.Equal(bck.Width, strip.Left)
+
+            Dim later As New TabLessTabControl()
+            later.TabPages.AddRange({New TabPage("First"), New TabPage("Last")})
+            later.SelectedIndex = 1
+            CType(textSwitcher, SwitcherText).TabLessTabControl = later
+            Assert.Equal("First|Last|", shown())
+            Assert.True(bck.Enabled)
+            Assert.False(fw.Enabled)
         End Using
     End Sub
 End Class
