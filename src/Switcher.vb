@@ -173,7 +173,7 @@ Public NotInheritable Class Switcher
         End Get
         Set(value As Lang)
             Langu = value
-            AdJustStateLabel()
+            AdjustStateLabel()
         End Set
     End Property
 
@@ -189,10 +189,10 @@ Public NotInheritable Class Switcher
 
 
     ''' <summary>
-    ''' A second Load handler, so the label shows the real page count once the control has loaded.
+    ''' The Load handler, so the label shows the real page count once the control has loaded.
     ''' </summary>
     Private Sub SW_LOAD() Handles MyBase.Load
-        AdJustStateLabel()
+        AdjustStateLabel()
     End Sub
 
     Public Property TabLessTabControl() As TabLessTabControl
@@ -202,13 +202,13 @@ Public NotInheritable Class Switcher
         Set(value As TabLessTabControl)
             ' DispWorker, the buttons' Enabled states and the label follow the new control.
             TabLessTabControl_ = value
-            AdJustStateLabel()
+            AdjustStateLabel()
             'Forces us to redraw
             Invalidate()
         End Set
     End Property
 
-    Private Sub AdJustStateLabel()
+    Private Sub AdjustStateLabel()
         DispWorker = TabLessTabControl_.SelectedIndex + 1
         BckButton.Enabled = TabLessTabControl_.SelectedIndex > 0
         FwButton.Enabled = TabLessTabControl_.SelectedIndex < TabLessTabControl_.TabCount - 1
@@ -240,7 +240,7 @@ Public NotInheritable Class Switcher
         End If
         ' After a step back a later page always exists, so forward is enabled again.
         FwButton.Enabled = True
-        AdJustStateLabel()
+        AdjustStateLabel()
     End Sub
     ''' <summary>
     ''' Page number shown in the label, counted from 1 and kept in step with the selected page.
@@ -256,6 +256,6 @@ Public NotInheritable Class Switcher
             FwButton.Enabled = True
         End If
         BckButton.Enabled = True
-        AdJustStateLabel()
+        AdjustStateLabel()
     End Sub
 End Class
