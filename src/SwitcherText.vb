@@ -270,14 +270,12 @@ Public Class SwitcherText
     End Property
 
     Private Sub ButtonHov(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FwButton.MouseEnter, BckButton.MouseEnter
-        Dim But As Label = TryCast(sender, Label)
-        But.ForeColor = ButtonHover_
+        CType(sender, Label).ForeColor = ButtonHover_
 
     End Sub
 
     Private Sub ButtonMD(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FwButton.MouseDown, BckButton.MouseDown
-        Dim But As Label = TryCast(sender, Label)
-        But.ForeColor = ButMD
+        CType(sender, Label).ForeColor = ButMD
     End Sub
 
     ''' <summary>
@@ -295,8 +293,7 @@ Public Class SwitcherText
     ''' back rather than the normal colour.
     ''' </summary>
     Private Sub ButUp(sender As Object, e As System.EventArgs) Handles FwButton.MouseUp, BckButton.MouseUp
-        Dim But As Label = TryCast(sender, Label)
-        But.ForeColor = ButtonHover_
+        CType(sender, Label).ForeColor = ButtonHover_
     End Sub
 
     Public Property Radius() As Integer
