@@ -34,7 +34,7 @@ Public Class SwitcherText
     Dim Langu As Lang = Lang.English
     Dim LabelBorder_ As BorderStyle = BorderStyle.FixedSingle
 
-    Dim OL As Color = Color.Gray
+    Dim OtherLabelsForeColor_ As Color = Color.Gray
 
     Public Property ButtonMouseDownColor() As Color
         Get
@@ -126,10 +126,10 @@ Public Class SwitcherText
     ''' </summary>
     Public Property OtherLabelsForeColor() As Color
         Get
-            Return OL
+            Return OtherLabelsForeColor_
         End Get
         Set(ByVal value As Color)
-            OL = value
+            OtherLabelsForeColor_ = value
             rArrow.ForeColor = value
             lArrow.ForeColor = value
         End Set
@@ -137,7 +137,7 @@ Public Class SwitcherText
 
 
 
-    Private Sub L() Handles Me.Load
+    Private Sub SwitcherText_Load() Handles Me.Load
         AdjustStateLabel()
     End Sub
 
